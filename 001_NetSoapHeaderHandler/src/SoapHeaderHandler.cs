@@ -7,6 +7,11 @@ namespace NetSoapHeaderHandler
     /// </summary>
     public class SoapHeaderHandler : SoapHeader
     {
+        /// <summary>
+        /// The session key that sign-in returns; sent as is in every request carrying this header.
+        /// </summary>
+        public string EJBKey;
+
         public SoapHeaderHandler()
         {
         }
