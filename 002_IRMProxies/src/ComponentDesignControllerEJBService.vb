@@ -20,9 +20,8 @@ Public Class ComponentDesignControllerEJBService
     Public headerValue As SoapHeaderHandler
 
     ''' <summary>
-    ''' Every method in this class carries an Out SOAP header bound to headerValue. The field is
-    ''' filled from each response header, not sent with requests. Each call on this instance
-    ''' overwrites it.
+    ''' Every method in this class carries an In SOAP header bound to headerValue. Each request
+    ''' sends what the field holds at that moment, and no response updates it.
     ''' </summary>
     Public Sub New()
         ' The class is marked DebuggerStepThrough, so the debugger steps over these methods. A
@@ -34,7 +33,7 @@ Public Class ComponentDesignControllerEJBService
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ClientControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ClientControllerEJB")>  _
     Public Function getComponentDesignControllerAsString() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' This is the only operation bound to the ClientControllerEJB namespace; every other
@@ -50,7 +49,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub updateProfileImage(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object, ByVal profileImage As String)
         ' Ids arrive as Object so that COM callers can pass them as strings. The CType to Long
         ' runs before any request is made. Nothing becomes 0 and "42" becomes 42. "12.6"
@@ -62,7 +61,7 @@ Public Class ComponentDesignControllerEJBService
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function addDefaultOld(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal defaultName As String, ByVal defaultImage As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         ' The first argument to Invoke must equal this method's own name. The proxy finds the
@@ -77,7 +76,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getUserGroupListByProfileId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getUserGroupListByProfileId", New Object() {CType(profileId,Long)})
@@ -87,7 +86,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultByName(ByVal definitionName As String, ByVal defaultName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Both names are sent as given, with no trimming or case change here. The definition
         ' name must be passed first.
@@ -98,7 +97,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub deleteProfile(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object)
         ' A Sub has no return value, so a server-side failure reaches the caller only as the
         ' exception thrown by Invoke. There is no status value to test.
@@ -108,7 +107,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultListByDefinitionId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getDefaultListByDefinitionId", New Object() {CType(definitionId,Long)})
         Return CType(results(0),String)
@@ -117,7 +116,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultListForUserGroup(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Both ids are converted before anything is sent. A bad first value throws before the
         ' second is looked at. The array order must stay userId then definitionId to match the
@@ -127,7 +126,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub deleteProfileListForUserGroup(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object, ByVal xml As String)
         ' The group list travels as an XML string passed through unchanged. This proxy neither
@@ -136,7 +135,7 @@ Public Class ComponentDesignControllerEJBService
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub addProfileListForUserGroup(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object, ByVal xml As String)
         ' Same shape as the delete call: the profile id is converted to Long, and the xml
@@ -146,7 +145,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getProfileImageByName(ByVal definitionName As String, ByVal profileName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Lookup by name rather than id, so no numeric conversion happens. Both strings go out
         ' unchanged, definitionName first.
@@ -157,14 +156,14 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getDefaultById", New Object() {CType(defaultId,Long)})
         Return CType(results(0),String)
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub deleteDefaultListForUserGroup(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object, ByVal xml As String)
         ' The default id is converted to Long before the call. The xml is not inspected here.
@@ -173,7 +172,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub addDefaultListForUserGroup(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object, ByVal xml As String)
         Me.Invoke("addDefaultListForUserGroup", New Object() {CType(defaultId,Long), xml})
     End Sub
@@ -181,7 +180,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultImageById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getDefaultImageById", New Object() {CType(defaultId,Long)})
         Return CType(results(0),String)
@@ -190,7 +189,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getProfileByName(ByVal definitionName As String, ByVal profileName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getProfileByName", New Object() {definitionName, profileName})
         Return CType(results(0),String)
@@ -198,7 +197,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultList() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Unlike getPickListList, this list call takes no block arguments, so the whole result
         ' comes back in one string.
@@ -207,7 +206,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getProfileById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getProfileById", New Object() {CType(profileId,Long)})
@@ -215,7 +214,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function addPickListEntry(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object, ByVal value As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         Dim results() As Object = Me.Invoke("addPickListEntry", New Object() {CType(pickListId,Long), value})
@@ -225,7 +224,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub deletePickListEntry(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal entryId As Object)
         ' The entry id is converted before the call. An invalid value throws here, and no
@@ -234,7 +233,7 @@ Public Class ComponentDesignControllerEJBService
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getPickListById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getPickListById", New Object() {CType(pickListId,Long)})
@@ -242,7 +241,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub updateProfile(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object, ByVal profile As String)
         ' The profile text is sent unchanged alongside the converted id.
@@ -251,14 +250,14 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getProfileImageById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal profileId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getProfileImageById", New Object() {CType(profileId,Long)})
         Return CType(results(0),String)
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getBeanId() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getBeanId", New Object(-1) {})
@@ -267,7 +266,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getProfileListForUserGroup(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Same conversion and order as getDefaultListForUserGroup: userId first, definitionId
         ' second.
@@ -276,7 +275,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getProfileList() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' No arguments and no paging; the full profile list comes back as one string.
@@ -287,7 +286,7 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub addPickListEntryListForUser(ByVal xml As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object)
         ' Here the xml argument comes first and the user id second, the reverse of the profile
         ' and default assignment calls. Invoke serializes the array by position against this
@@ -298,14 +297,14 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getProfileListByComponentDefinitionId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitonId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getProfileListByComponentDefinitionId", New Object() {CType(definitonId,Long)})
         Return CType(results(0),String)
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub updateDefault(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object, ByVal xml As String)
         ' The xml replaces the default's content as given. Only the id is converted.
@@ -315,21 +314,21 @@ Public Class ComponentDesignControllerEJBService
     '''<remarks/>
     <System.Runtime.InteropServices.ComVisibleAttribute(true),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getPickListEntryById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal entryId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getPickListEntryById", New Object() {CType(entryId,Long)})
         Return CType(results(0),String)
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub updatePickListEntry(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal entryId As Object, ByVal value As String)
         Me.Invoke("updatePickListEntry", New Object() {CType(entryId,Long), value})
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function addProfile(ByVal xml As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         Dim results() As Object = Me.Invoke("addProfile", New Object() {xml})
@@ -338,7 +337,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function addProfileOld(ByVal name As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal definitionId As Object, ByVal profile As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         Dim results() As Object = Me.Invoke("addProfileOld", New Object() {name, CType(definitionId,Long), profile})
@@ -349,7 +348,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function addPickList(ByVal name As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal dataType As Object) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         ' dataType is converted to Integer, not Long, so its range is that of a 32-bit value.
         ' "3000000000" throws OverflowException before the call, although the same string
@@ -361,7 +360,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub updateDefaultImage(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object, ByVal defaultImage As String)
         ' The image string is sent as given. Only the id is converted.
         Me.Invoke("updateDefaultImage", New Object() {CType(defaultId,Long), defaultImage})
@@ -369,7 +368,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function addDefault(ByVal xml As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         Dim results() As Object = Me.Invoke("addDefault", New Object() {xml})
         ' The id of the new default is returned as a boxed Long.
@@ -378,14 +377,14 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDefaultImageByName(ByVal definitionName As String, ByVal defaultName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getDefaultImageByName", New Object() {definitionName, defaultName})
         Return CType(results(0),String)
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub updatePickList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object, ByVal name As String)
         Me.Invoke("updatePickList", New Object() {CType(pickListId,Long), name})
@@ -393,7 +392,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getPickListEntryList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object, ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' blockStart and blockSize are Integers passed unchanged, with no range or sign checks
         ' here. A negative or zero block size reaches the server as given.
@@ -403,7 +402,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getPickListList(ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' The block arguments are sent as given. Any paging across calls is left to the
         ' caller.
@@ -413,7 +412,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getEmptyProfile(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanCompDefID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' filePlanCompDefID goes through the same Long conversion as the other ids, so Nothing
         ' is sent as 0.
@@ -422,7 +421,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getPickListEntryListForUser(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Here the pick list id comes before the user id. The add and delete calls for the
@@ -433,7 +432,7 @@ Public Class ComponentDesignControllerEJBService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Sub deletePickListEntryListForUser(ByVal xml As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal userId As Object)
         ' Same argument order as the add call: xml first, then the user id converted to Long.
         ' The array must match the declared parameter order.
@@ -441,7 +440,7 @@ Public Class ComponentDesignControllerEJBService
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Function getUserGroupListByDefaultId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getUserGroupListByDefaultId", New Object() {CType(defaultId,Long)})
@@ -449,7 +448,7 @@ Public Class ComponentDesignControllerEJBService
     End Function
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub deleteDefault(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal defaultId As Object)
         ' The default id is converted before the call. An invalid value throws here, and no
@@ -458,7 +457,7 @@ Public Class ComponentDesignControllerEJBService
     End Sub
     
     '''<remarks/>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ComponentDesignControllerEJB")>  _
     Public Sub deletePickList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal pickListId As Object)
         ' The pick list id is converted before the call. An invalid value throws here, and no

@@ -18,9 +18,9 @@ Public Class LifeCycleDesignControllerEJBService
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     
     ''' <summary>
-    ''' Every operation declares this field as an Out header, so it is read from responses and
-    ''' never sent. It must stay a public member with exactly this name, because the header
-    ''' attributes refer to it by that string.
+    ''' Every operation declares this field as an In header, so it is sent with each request and
+    ''' never read from responses. It must stay a public member with exactly this name, because
+    ''' the header attributes refer to it by that string.
     ''' </summary>
     Public headerValue As SoapHeaderHandler
     
@@ -37,7 +37,7 @@ Public Class LifeCycleDesignControllerEJBService
     ''' namespace, so aligning it with the others would change what is sent and what can be read
     ''' back.
     ''' </summary>
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ClientControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ClientControllerEJB")>  _
     Public Function getLifeCycleDesignControllerAsString() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Invoke looks up this method's SOAP metadata by the name string, so the string must
@@ -51,7 +51,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub deleteDisposalAuthority(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal disposalAuthorityId As Object)
         ' The ID is taken as Object so COM callers can pass it as a BSTR, but it is converted
@@ -62,7 +62,7 @@ Public Class LifeCycleDesignControllerEJBService
     End Sub
     
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB"),  _
-     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out)>  _
+     System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getDisposalAuthorityList() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' The whole list comes back as a single string in the "result" part. Parsing it is
         ' left to the caller.
@@ -70,7 +70,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub updateLifeCycleManagementCode(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleManagementCodeID As Object, ByVal lifeCycleManagementCodeXML As String)
         ' RPC parameters are written in the order of this array, so it must keep the declared
@@ -78,7 +78,7 @@ Public Class LifeCycleDesignControllerEJBService
         Me.Invoke("updateLifeCycleManagementCode", New Object() {CType(lifeCycleManagementCodeID,Long), lifeCycleManagementCodeXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub addComponentToLifeCycleSuspension(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleSuspensionID As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentID As Object)
         ' Both IDs go through the same Long conversion, so passing them in swapped order still
@@ -87,7 +87,7 @@ Public Class LifeCycleDesignControllerEJBService
         Me.Invoke("addComponentToLifeCycleSuspension", New Object() {CType(lifeCycleSuspensionID,Long), CType(filePlanComponentID,Long)})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function addDisposalAuthority(ByVal disposalAuthorityXML As String) As <System.Xml.Serialization.SoapElementAttribute("result"), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
         ' The XML string is sent as given. It is not parsed or checked on this side, so
@@ -100,7 +100,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),Long)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub addLifeCycleManagementCodePhasePermissionList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleCodePhaseID As Object, ByVal phasePermissionListXML As String)
         ' The permission list travels as one XML string keyed by the phase ID. Add, change and
@@ -108,7 +108,7 @@ Public Class LifeCycleDesignControllerEJBService
         Me.Invoke("addLifeCycleManagementCodePhasePermissionList", New Object() {CType(lifeCycleCodePhaseID,Long), phasePermissionListXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function addLifeCycleManagementCode(ByVal xmlString As String) As <System.Xml.Serialization.SoapElementAttribute("result"), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
         ' Same return handling as addDisposalAuthority: the result is a boxed Long, and a nil
@@ -117,13 +117,13 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),Long)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub deleteLifeCycleSuspension(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleSuspensionID As Object)
         Me.Invoke("deleteLifeCycleSuspension", New Object() {CType(lifeCycleSuspensionID,Long)})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCyclePhaseDefinitionList(ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' blockStart and blockSize are passed on unchanged. No range check is made here, so
@@ -132,41 +132,41 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleManagementCodePhasePermissionList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleCodePhaseId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getLifeCycleManagementCodePhasePermissionList", New Object() {CType(lifeCycleCodePhaseId,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub updateLifeCycleManagementCodePhase(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleCodePhaseID As Object, ByVal lifeCyclePhaseXML As String)
         ' Update calls return nothing. Success means only that no SOAP fault came back.
         Me.Invoke("updateLifeCycleManagementCodePhase", New Object() {CType(lifeCycleCodePhaseID,Long), lifeCyclePhaseXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub deleteLifeCyclePhaseDefinition(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCyclePhaseDefinitionID As Object)
         Me.Invoke("deleteLifeCyclePhaseDefinition", New Object() {CType(lifeCyclePhaseDefinitionID,Long)})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleSuspensionListForComponentId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getLifeCycleSuspensionListForComponentId", New Object() {CType(filePlanComponentID,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCyclePhaseDefinitionById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCyclePhaseDefinitionID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getLifeCyclePhaseDefinitionById", New Object() {CType(lifeCyclePhaseDefinitionID,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub removeComponentFromLifeCycleSuspension(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleSuspensionID As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentID As Object)
         ' Same argument order as addComponentToLifeCycleSuspension: suspension ID, then
@@ -174,14 +174,14 @@ Public Class LifeCycleDesignControllerEJBService
         Me.Invoke("removeComponentFromLifeCycleSuspension", New Object() {CType(lifeCycleSuspensionID,Long), CType(filePlanComponentID,Long)})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleSuspensionList() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getLifeCycleSuspensionList", New Object(-1) {})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub deleteLifeCycleManagementCodePhasePermissionList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleCodePhaseID As Object, ByVal phasePermissionListXML As String)
         ' Deletion takes the permission list XML as well as the phase ID. Both are sent, in
@@ -189,28 +189,28 @@ Public Class LifeCycleDesignControllerEJBService
         Me.Invoke("deleteLifeCycleManagementCodePhasePermissionList", New Object() {CType(lifeCycleCodePhaseID,Long), phasePermissionListXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleManagementCodeById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleManagementCodeID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getLifeCycleManagementCodeById", New Object() {CType(lifeCycleManagementCodeID,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub updateLifeCycleSuspension(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleSuspensionID As Object, ByVal lifeCycleSuspensionXML As String)
         ' Update calls return nothing. Success means only that no SOAP fault came back.
         Me.Invoke("updateLifeCycleSuspension", New Object() {CType(lifeCycleSuspensionID,Long), lifeCycleSuspensionXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getComponentListForLifeCycleSuspension(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleSuspensionID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getComponentListForLifeCycleSuspension", New Object() {CType(lifeCycleSuspensionID,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getBeanId() As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Takes no arguments, so it sends the same empty array used by the other parameterless
@@ -219,7 +219,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleManagementCodePhaseForId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal LifeCycleCodePhaseID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' The parameter name starts with a capital letter, unlike the rest; only its position
@@ -228,21 +228,21 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub changeLifeCycleManagementCodePhasePermissionList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleCodePhaseID As Object, ByVal phasePermissionListXML As String)
         ' Takes the same ID and XML pair as the add and delete permission-list calls.
         Me.Invoke("changeLifeCycleManagementCodePhasePermissionList", New Object() {CType(lifeCycleCodePhaseID,Long), phasePermissionListXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub deleteLifeCycleManagementCode(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleManagementCodeID As Object)
         ' Delete calls return nothing. Success means only that no SOAP fault came back.
         Me.Invoke("deleteLifeCycleManagementCode", New Object() {CType(lifeCycleManagementCodeID,Long)})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleSuspensionByName(ByVal lifeCycleSuspensionName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' The name is sent unchanged as a string. Unlike the ID lookups, no conversion happens
@@ -251,14 +251,14 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getDisposalAuthorityById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal disposalAuthorityId As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getDisposalAuthorityById", New Object() {CType(disposalAuthorityId,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleManagementCodeList(ByVal blockStart As Integer, ByVal blockSize As Integer) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' Same paging arguments as getLifeCyclePhaseDefinitionList, passed through without
@@ -267,7 +267,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function addLifeCyclePhaseDefinition(ByVal lifeCyclePhaseDefinitionXML As String) As <System.Xml.Serialization.SoapElementAttribute("result"), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
         ' Same return handling as addDisposalAuthority: the result is a boxed Long, and a nil
@@ -276,7 +276,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),Long)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function addLifeCycleSuspension(ByVal lifeCycleSuspensionXML As String) As <System.Xml.Serialization.SoapElementAttribute("result"), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
         ' Same return handling as addDisposalAuthority: the result is a boxed Long, and a nil
@@ -285,7 +285,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),Long)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCyclePhaseDefinitionByName(ByVal lifeCyclePhaseDefName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' The name goes out as a plain string with no conversion, unlike the ID-based lookup
@@ -294,14 +294,14 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleSuspensionById(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleSuspensionID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         Dim results() As Object = Me.Invoke("getLifeCycleSuspensionById", New Object() {CType(lifeCycleSuspensionID,Long)})
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleManagementCodePhaseList(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCycleCodeID As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' This ID names the management code whose phases are listed, not a phase. It is
@@ -310,7 +310,7 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Function getLifeCycleManagementCodeByName(ByVal lifeCycleManagementCodeName As String) As <System.Xml.Serialization.SoapElementAttribute("result")> String
         ' The name goes out as a plain string with no conversion, unlike
@@ -319,14 +319,14 @@ Public Class LifeCycleDesignControllerEJBService
         Return CType(results(0),String)
     End Function
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub updateDisposalAuthority(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal disposalAuthorityId As Object, ByVal disposalAuthorityXML As String)
         ' Update calls return nothing. Success means only that no SOAP fault came back.
         Me.Invoke("updateDisposalAuthority", New Object() {CType(disposalAuthorityId,Long), disposalAuthorityXML})
     End Sub
     
-    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.Out),  _
+    <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LifeCycleDesignControllerEJB")>  _
     Public Sub updateLifeCyclePhaseDefinition(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal lifeCyclePhaseDefinitionID As Object, ByVal lifeCyclePhaseDefinitionXML As String)
         ' Update calls return nothing. Success means only that no SOAP fault came back.
