@@ -12,13 +12,9 @@ Public Class DesignTests
         Me.router = router
     End Sub
 
-    Private Function Signed(Of T As {System.Web.Services.Protocols.SoapHttpClientProtocol, New})() As T
-        Return router.Proxy(Of T)(New SoapHeaderHandler() With {.EJBKey = router.SignIn()})
-    End Function
-
     <Fact>
     Public Sub ComponentDesignAddsProfilesAndSendsNamesInOrder()
-        Dim design = Signed(Of ComponentDesignControllerEJBService)()
+        Dim design = router.Signed(Of ComponentDesignControllerEJBService)()
         Assert.IsType(Of Long)(design.addProfile("<profile/>"))
         Assert.Equal("<getDefaultByName><definitionName>Box</definitionName><defaultName>Blue</defaultName></getDefaultByName>", design.getDefaultByName("Box", "Blue"))
     End Sub
@@ -31,7 +27,7 @@ Public Class DesignTests
 
     <Fact>
     Public Sub LifeCycleDesignAddsSuspensionsAndSendsTheId()
-        Dim design = Signed(Of LifeCycleDesignControllerEJBService)()
+        Dim design = router.Signed(Of LifeCycleDesignControllerEJBService)()
         Assert.IsType(Of Long)(design.addLifeCycleSuspension("<suspension/>"))
         Assert.Equal("<getLifeCycleManagementCodePhaseForId><LifeCycleCodePhaseID>42</LifeCycleCodePhaseID></getLifeCycleManagementCodePhaseForId>", design.getLifeCycleManagementCodePhaseForId("42"))
     End Sub

@@ -40,6 +40,22 @@ Public Class RouterFixture
         Return CType(made, T)
     End Function
 
+    ''' <summary>
+    ''' A 002 proxy at the stand-in, signed in, with the key in its headerValue.
+    ''' </summary>
+    Public Function Signed(Of T As {SoapHttpClientProtocol, New})() As T
+        Return Proxy(Of T)(New IRMProxies.SoapHeaderHandler() With {.EJBKey = SignIn()})
+    End Function
+
+    ''' <summary>
+    ''' The last call the stand-in received, echoed as XML text.
+    ''' </summary>
+    Public ReadOnly Property LastCall As String
+        Get
+            Return router.LastCall
+        End Get
+    End Property
+
     Public Sub Dispose() Implements IDisposable.Dispose
         router.Close()
     End Sub

@@ -390,10 +390,9 @@ Public Class FilePlanComponentControllerEJBService
      System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Runtime.InteropServices.ComVisibleAttribute(true)>  _
     Public Function openContentStreamForRead(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal fpcId As Object, ByVal contentID As String) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
-        ' contentID is declared as String but is sent as a Long. For example, "17" becomes 17,
-        ' while a value that is not a whole number in text form throws InvalidCastException
-        ' before the request is made.
-        Dim results() As Object = Me.Invoke("openContentStreamForRead", New Object() {CLng(fpcId), CLng(contentID)})
+        ' contentID is declared as String and is sent as the string given; only fpcId is
+        ' converted with CLng.
+        Dim results() As Object = Me.Invoke("openContentStreamForRead", New Object() {CLng(fpcId), contentID})
         Return CType(results(0),Long)
     End Function
     

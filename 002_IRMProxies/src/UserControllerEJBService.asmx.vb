@@ -53,7 +53,7 @@ Public Class UserControllerEJBService
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.UserControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.UserControllerEJB"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function getGroupByExternalGroupId(ByVal extGroupId As String, <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal hostId As Object, ByVal checkAccess As Boolean) As <System.Xml.Serialization.SoapElementAttribute("result")> String
-        Dim results() As Object = Me.Invoke("getGroupByExternalGroupId", New Object() {CType(extGroupId,Long), CType(hostId,Long), checkAccess})
+        Dim results() As Object = Me.Invoke("getGroupByExternalGroupId", New Object() {extGroupId, CType(hostId,Long), checkAccess})
         Return CType(results(0),String)
     End Function
     

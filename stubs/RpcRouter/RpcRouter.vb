@@ -40,6 +40,12 @@ Public Class Router
     Private keyCount As Long
     Private numberCount As Long
 
+    ''' <summary>
+    ''' The last call received, as XML text: the operation's name as the element and each
+    ''' parameter as a child with the text received.
+    ''' </summary>
+    Public Property LastCall As String
+
     Public Sub New(ByVal port As Integer)
         listener.Prefixes.Add("http://localhost:" & port & "/")
     End Sub
@@ -110,8 +116,13 @@ Public Class Router
             signedIn = key IsNot Nothing AndAlso sessions.Contains(key.InnerText)
         End SyncLock
 
+        Dim echo As XmlElement = New XmlDocument().CreateElement(operation)
+        For Each parameter As XmlElement In parameters
+            echo.AppendChild(echo.OwnerDocument.CreateElement(parameter.LocalName)).InnerText = parameter.InnerText
+        Next
+        LastCall = echo.OuterXml
         Dim type As String = "xsd:string"
-        Dim result As String
+        Dim result As String = LastCall
         If operation.StartsWith("integration") Then
             Dim user As String = If(parameters.Count > 0, parameters(0).InnerText, "")
             If user = "" Then Throw New InvalidOperationException("Sign-in refused: no user name.")
@@ -125,12 +136,6 @@ Public Class Router
         ElseIf NumberOperations.Contains(operation) Then
             type = "xsd:long"
             result = Interlocked.Increment(numberCount).ToString()
-        Else
-            Dim echo As XmlElement = New XmlDocument().CreateElement(operation)
-            For Each parameter As XmlElement In parameters
-                echo.AppendChild(echo.OwnerDocument.CreateElement(parameter.LocalName)).InnerText = parameter.InnerText
-            Next
-            result = echo.OuterXml
         End If
         If operation = "logout" Then
             SyncLock sessions
