@@ -29,6 +29,15 @@ Public Class ControllerTests
     End Sub
 
     <Fact>
+    Public Sub RecordsOperationsSendIdsAsLongWhenTheCallerGivesText()
+        Dim records = router.Signed(Of RecordsOperationsControllerEJBService)()
+        records.convertReservationToChargeOut("9", 1, "<chargeOut/>")
+        Assert.Equal("long int string", router.LastTypes)
+        records.putAway("5", "2026-01-02", "1")
+        Assert.Equal("long string int", router.LastTypes)
+    End Sub
+
+    <Fact>
     Public Sub ConfigurationFindsAHostAndReadsAUserSetting()
         Dim config = router.Signed(Of ConfigControllerEJBService)()
         Assert.IsType(Of Long)(config.getHostIDByHostName("archive"))
@@ -55,6 +64,19 @@ Public Class ControllerTests
         Dim components = router.Signed(Of FilePlanComponentControllerEJBService)()
         Assert.IsType(Of Long)(components.openContentStreamForRead("4", "doc-17"))
         Assert.Equal("<openContentStreamForRead><fpcId>4</fpcId><contentID>doc-17</contentID></openContentStreamForRead>", router.LastCall)
+    End Sub
+
+    <Fact>
+    Public Sub FilePlanComponentsSendIdsAsLongWhenTheCallerGivesText()
+        Dim components = router.Signed(Of FilePlanComponentControllerEJBService)()
+        components.removeFromSource("1", "2", "3")
+        Assert.Equal("long long long", router.LastTypes)
+        components.getFilePlanComponentPrimaryViewId("4")
+        Assert.Equal("long", router.LastTypes)
+        components.setSource("1", "2", "3", "4")
+        Assert.Equal("long long long long", router.LastTypes)
+        components.readContentStream("4", "512")
+        Assert.Equal("long long", router.LastTypes)
     End Sub
 
     <Fact>

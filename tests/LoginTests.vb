@@ -16,7 +16,8 @@ Public Class LoginTests
     Public Sub IrmLoginSignsInListsAndRefusesAnEmptyUser()
         Dim login As New IRMProxies.LoginManagerEJBService() With {.Url = router.Url}
         Dim first As String = login.integrationLogin("jsmith", "secret", "records", "host", "en")
-        Dim second As String = login.integrationHostLogin("jsmith", 7L, "secret", "records", "<groups/>", "en")
+        Dim second As String = login.integrationHostLogin("jsmith", "7", "secret", "records", "<groups/>", "en")
+        Assert.Equal("string long string string string string", router.LastTypes)
         Assert.StartsWith("jsmith-", first)
         Assert.StartsWith("jsmith-", second)
         Assert.NotEqual(first, second)

@@ -56,6 +56,15 @@ Public Class RouterFixture
         End Get
     End Property
 
+    ''' <summary>
+    ''' The wire type of each parameter of that call, one space between each.
+    ''' </summary>
+    Public ReadOnly Property LastTypes As String
+        Get
+            Return router.LastTypes
+        End Get
+    End Property
+
     Public Sub Dispose() Implements IDisposable.Dispose
         router.Close()
     End Sub

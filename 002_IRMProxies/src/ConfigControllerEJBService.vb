@@ -103,7 +103,7 @@ Public Class ConfigControllerEJBService
     ''' </summary>
     <System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ConfigurationControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.ConfigurationControllerEJB")>  _
-    Public Function getHostIDByHostName(ByVal hostName As String) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch)> Object
+    Public Function getHostIDByHostName(ByVal hostName As String) As <System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
         Dim results() As Object = Me.Invoke("getHostIDByHostName", New Object() {hostName})
         ' If the response has no result, this returns 0 rather than failing. Callers cannot
         ' tell that apart from a host whose ID really is 0.

@@ -116,7 +116,7 @@ Public Class FilePlanComponentControllerEJBService
      System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Runtime.InteropServices.ComVisibleAttribute(true)>  _
     Public Sub removeFromSource(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal sourceId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanViewId As Object)
-        Me.Invoke("removeFromSource", New Object() {filePlanComponentId, CLng(sourceId), CLng(filePlanViewId)})
+        Me.Invoke("removeFromSource", New Object() {CLng(filePlanComponentId), CLng(sourceId), CLng(filePlanViewId)})
     End Sub
     
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.FilePlanComponentControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.FilePlanComponentControllerEJB"),  _
@@ -151,7 +151,7 @@ Public Class FilePlanComponentControllerEJBService
      System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Runtime.InteropServices.ComVisibleAttribute(true)>  _
     Public Function getFilePlanComponentPrimaryViewId(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object) As <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch), System.Xml.Serialization.SoapElementAttribute("result")> Object
-        Dim results() As Object = Me.Invoke("getFilePlanComponentPrimaryViewId", New Object() {filePlanComponentId})
+        Dim results() As Object = Me.Invoke("getFilePlanComponentPrimaryViewId", New Object() {CLng(filePlanComponentId)})
         Return CType(results(0),Long)
     End Function
     
@@ -260,7 +260,7 @@ Public Class FilePlanComponentControllerEJBService
      System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In),  _
      System.Runtime.InteropServices.ComVisibleAttribute(true)>  _
     Public Sub setSource(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal viewId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal filePlanComponentId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal oldSourceId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal newSourceId As Object)
-        Me.Invoke("setSource", New Object() {viewId, CLng(filePlanComponentId), CLng(oldSourceId), CLng(newSourceId)})
+        Me.Invoke("setSource", New Object() {CLng(viewId), CLng(filePlanComponentId), CLng(oldSourceId), CLng(newSourceId)})
     End Sub
     
     <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.FilePlanComponentControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.FilePlanComponentControllerEJB"),  _
@@ -495,7 +495,7 @@ Public Class FilePlanComponentControllerEJBService
      System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.FilePlanComponentControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.FilePlanComponentControllerEJB"),  _
      System.Web.Services.Protocols.SoapHeaderAttribute("headerValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.In)>  _
     Public Function readContentStream(<System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal streamId As Object, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)> ByVal chunkSize As Object) As <System.Xml.Serialization.SoapElementAttribute("result")> String
-        Dim results() As Object = Me.Invoke("readContentStream", New Object() {CLng(streamId), chunkSize})
+        Dim results() As Object = Me.Invoke("readContentStream", New Object() {CLng(streamId), CLng(chunkSize)})
         Return CType(results(0),String)
     End Function
     

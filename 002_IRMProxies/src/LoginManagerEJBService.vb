@@ -50,9 +50,9 @@ Public Class LoginManagerEJBService
 
     <SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LoginManagerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.LoginManagerEJB")> _
     Public Function integrationHostLogin(ByVal extUserId As String, ByVal hostId As Object, ByVal password As String, ByVal database As String, ByVal groupListXML As String, ByVal languageCode As String) As <SoapElementAttribute("result")> String
-        ' hostId is an Object passed without conversion, so its serialized type follows the
-        ' caller. The ByName variant always sends a string instead.
-        Dim results() As Object = Me.Invoke("integrationHostLogin", New Object() {extUserId, hostId, password, database, groupListXML, languageCode})
+        ' hostId is converted to Long, whatever the caller passes. The ByName variant sends the
+        ' host's name as a string instead.
+        Dim results() As Object = Me.Invoke("integrationHostLogin", New Object() {extUserId, CType(hostId, Long), password, database, groupListXML, languageCode})
         Return CType(results(0), String)
     End Function
 

@@ -50,9 +50,8 @@ Public Class RecordsOperationsControllerEJBService
     ''' </summary>
     <SoapHeaderAttribute("headerValue", Direction:=SoapHeaderDirection.In), SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.RecordsOperationsControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.RecordsOperationsControllerEJB")> _
     Public Function convertReservationToChargeOut(<MarshalAs(UnmanagedType.BStr)> ByVal lReservationID As Object, ByVal enumValidateUserForChargeOut As Integer, ByVal strXML As String) As <SoapElementAttribute("result"), MarshalAs(UnmanagedType.IDispatch)> Object
-        ' lReservationID is passed through without a Long conversion, so its serialized type
-        ' is whatever runtime type the caller supplies.
-        Dim results() As Object = Me.Invoke("convertReservationToChargeOut", New Object() {lReservationID, enumValidateUserForChargeOut, strXML})
+        ' lReservationID is converted to Long, so it always goes out as a long.
+        Dim results() As Object = Me.Invoke("convertReservationToChargeOut", New Object() {CType(lReservationID, Long), enumValidateUserForChargeOut, strXML})
         ' The result is converted to Long and returned boxed as Object. A Nothing result
         ' becomes 0, and a value that cannot convert throws InvalidCastException.
         Return CType(results(0), Long)
@@ -90,10 +89,9 @@ Public Class RecordsOperationsControllerEJBService
 
     <SoapHeaderAttribute("headerValue", Direction:=SoapHeaderDirection.In), SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.RecordsOperationsControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.RecordsOperationsControllerEJB")> _
     Public Sub putAway(<MarshalAs(UnmanagedType.BStr)> ByVal lChargeOutID As Object, ByVal strPutAwayDate As String, <MarshalAs(UnmanagedType.BStr)> ByVal enumValidateUserForChargeOut As Object)
-        ' Both lChargeOutID and enumValidateUserForChargeOut are sent with their
-        ' caller-supplied runtime types. No Long or Integer conversion happens here, unlike in
+        ' lChargeOutID is converted to Long and enumValidateUserForChargeOut to Integer, as in
         ' deleteChargeOut.
-        Me.Invoke("putAway", New Object() {lChargeOutID, strPutAwayDate, enumValidateUserForChargeOut})
+        Me.Invoke("putAway", New Object() {CType(lChargeOutID, Long), strPutAwayDate, CType(enumValidateUserForChargeOut, Integer)})
     End Sub
 
     <SoapHeaderAttribute("headerValue", Direction:=SoapHeaderDirection.In), SoapRpcMethodAttribute("", RequestNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.RecordsOperationsControllerEJB", ResponseNamespace:="http://ibm.com/com.ibm.gre.engine.ejb.facade.RecordsOperationsControllerEJB")> _

@@ -46,6 +46,11 @@ Public Class Router
     ''' </summary>
     Public Property LastCall As String
 
+    ''' <summary>
+    ''' The xsi:type of each parameter of the last call, without its prefix, one space between each.
+    ''' </summary>
+    Public Property LastTypes As String
+
     Public Sub New(ByVal port As Integer)
         listener.Prefixes.Add("http://localhost:" & port & "/")
     End Sub
@@ -117,9 +122,13 @@ Public Class Router
         End SyncLock
 
         Dim echo As XmlElement = New XmlDocument().CreateElement(operation)
+        Dim types As New List(Of String)()
         For Each parameter As XmlElement In parameters
             echo.AppendChild(echo.OwnerDocument.CreateElement(parameter.LocalName)).InnerText = parameter.InnerText
+            Dim typeName As String = parameter.GetAttribute("type", XsiNs)
+            types.Add(typeName.Substring(typeName.IndexOf(":"c) + 1))
         Next
+        LastTypes = String.Join(" ", types)
         LastCall = echo.OuterXml
         Dim type As String = "xsd:string"
         Dim result As String = LastCall
