@@ -173,6 +173,6 @@ Public Class FilePlanDesignControllerEJBService
         Dim results() As Object = Me.Invoke("addFilePlanView", New Object() {filePlanViewXML})
         ' Returned exactly as deserialized, without the Long conversion used in
         ' addRelationshipDefinition, so callers get whatever type the response produced.
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
 End Class
