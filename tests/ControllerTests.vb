@@ -2,7 +2,7 @@ Imports IRMProxies
 Imports Xunit
 
 ''' <summary>
-''' Jobs 5, 7, 8, 9, 11 and 14: the other 002 controllers, signed in, with the key in headerValue.
+''' Jobs 5, 7, 8, 9, 11 and 14: the other IRMProxies controllers, signed in, with the key in headerValue.
 ''' </summary>
 <Collection("router")>
 Public Class ControllerTests

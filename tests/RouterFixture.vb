@@ -41,7 +41,7 @@ Public Class RouterFixture
     End Function
 
     ''' <summary>
-    ''' A 002 proxy at the stand-in, signed in, with the key in its headerValue.
+    ''' An IRMProxies proxy at the stand-in, signed in, with the key in its headerValue.
     ''' </summary>
     Public Function Signed(Of T As {SoapHttpClientProtocol, New})() As T
         Return Proxy(Of T)(New IRMProxies.SoapHeaderHandler() With {.EJBKey = SignIn()})
