@@ -3,7 +3,7 @@ Imports NetWebServicesClientProxy.ibm.com
 Imports Xunit
 
 ''' <summary>
-''' Jobs 10 and 12: NetWebServicesClientProxyibmcom's file plan components and file plan design, blocking and Begin/End.
+''' NetWebServicesClientProxyibmcom's file plan components and file plan design, blocking and Begin/End.
 ''' </summary>
 <Collection("router")>
 Public Class ClientProxyTests

@@ -2,7 +2,7 @@ Imports IRMProxies
 Imports Xunit
 
 ''' <summary>
-''' Jobs 5, 7, 8, 9, 11 and 14: the other IRMProxies controllers, signed in, with the key in headerValue.
+''' The other IRMProxies controllers, signed in, with the key in headerValue.
 ''' </summary>
 <Collection("router")>
 Public Class ControllerTests

@@ -2,7 +2,7 @@ Imports IRMProxies
 Imports Xunit
 
 ''' <summary>
-''' Jobs 6 and 13: component design and life cycle design send the session key.
+''' Component design and life cycle design send the session key.
 ''' </summary>
 <Collection("router")>
 Public Class DesignTests

@@ -2,7 +2,7 @@ Imports System.Web.Services.Protocols
 Imports Xunit
 
 ''' <summary>
-''' Jobs 1 and 2: sign in, data sources and engine version, through both login proxies.
+''' Sign in, data sources and engine version, through both login proxies.
 ''' </summary>
 <Collection("router")>
 Public Class LoginTests

@@ -3,7 +3,7 @@ Imports NetWebServicesClientProxy.ibm.com
 Imports Xunit
 
 ''' <summary>
-''' Jobs 3 and 4: the session key in the header of both libraries, and the client controller.
+''' The session key in the header of both libraries, and the client controller.
 ''' </summary>
 <Collection("router")>
 Public Class SessionTests
